@@ -2,7 +2,7 @@ Imports System.Data.OleDb
 Partial Public Class F1
     Inherits System.Windows.Forms.Form
 
-    Sub Form1_Load(sender As Object, e As EventArgs)
+    Sub Form1_Load(sender As Object, e As EventArgs) Handles Me.Load
 
         ' These defaults and counters are set before the M1 loaders run.
         max_hour = 24
@@ -132,17 +132,17 @@ Partial Public Class F1
         ' A type other than these six leaves the picture unchanged.
         Select Case Type_Doll
             Case "HG"
-                P3_Doll_Image.Image = Image.FromFile(Application.StartupPath + "\image\HG\" + P3_DG1.Item(2, P3_DG1.CurrentCellAddress.Y).Value + ".gif")
+                P3_Doll_Image.Image = Image.FromFile(Application.StartupPath + "/image/HG/" + P3_DG1.Item(2, P3_DG1.CurrentCellAddress.Y).Value + ".gif")
             Case "SMG"
-                P3_Doll_Image.Image = Image.FromFile(Application.StartupPath + "\image\SMG\" + P3_DG1.Item(2, P3_DG1.CurrentCellAddress.Y).Value + ".gif")
+                P3_Doll_Image.Image = Image.FromFile(Application.StartupPath + "/image/SMG/" + P3_DG1.Item(2, P3_DG1.CurrentCellAddress.Y).Value + ".gif")
             Case "AR"
-                P3_Doll_Image.Image = Image.FromFile(Application.StartupPath + "\image\AR\" + P3_DG1.Item(2, P3_DG1.CurrentCellAddress.Y).Value + ".gif")
+                P3_Doll_Image.Image = Image.FromFile(Application.StartupPath + "/image/AR/" + P3_DG1.Item(2, P3_DG1.CurrentCellAddress.Y).Value + ".gif")
             Case "RF"
-                P3_Doll_Image.Image = Image.FromFile(Application.StartupPath + "\image\RF\" + P3_DG1.Item(2, P3_DG1.CurrentCellAddress.Y).Value + ".gif")
+                P3_Doll_Image.Image = Image.FromFile(Application.StartupPath + "/image/RF/" + P3_DG1.Item(2, P3_DG1.CurrentCellAddress.Y).Value + ".gif")
             Case "MG"
-                P3_Doll_Image.Image = Image.FromFile(Application.StartupPath + "\image\MG\" + P3_DG1.Item(2, P3_DG1.CurrentCellAddress.Y).Value + ".gif")
+                P3_Doll_Image.Image = Image.FromFile(Application.StartupPath + "/image/MG/" + P3_DG1.Item(2, P3_DG1.CurrentCellAddress.Y).Value + ".gif")
             Case "SG"
-                P3_Doll_Image.Image = Image.FromFile(Application.StartupPath + "\image\SG\" + P3_DG1.Item(2, P3_DG1.CurrentCellAddress.Y).Value + ".gif")
+                P3_Doll_Image.Image = Image.FromFile(Application.StartupPath + "/image/SG/" + P3_DG1.Item(2, P3_DG1.CurrentCellAddress.Y).Value + ".gif")
         End Select
 
 

@@ -89,18 +89,17 @@ Partial Public Class F1
     Public tm, 행 As Byte
 
     ''' <summary>
-    ''' These three arrays are declared without bounds, so each stays Nothing until ReDim or an
-    ''' assignment gives it storage. Reading an element or Length before then throws
-    ''' NullReferenceException. P5_T0 holds Integer, so an integer division (\) by zero throws
-    ''' DivideByZeroException, and a result past 2,147,483,647 overflows.
+    ''' These three arrays have the bounds that their users index: P5_T0(1), P5_T1(5) and P5_T2(5).
+    ''' P5_T0 holds Integer, so an integer division (\) by zero throws DivideByZeroException, and a
+    ''' result past 2,147,483,647 overflows.
     ''' </summary>
-    Public P5_T0() As Integer
+    Public P5_T0(1) As Integer
     ''' <summary>
     ''' P5_T1 and P5_T2 hold Double. Dividing by zero gives Infinity or NaN here instead of an
     ''' exception, and NaN compares unequal to every value, itself included.
     ''' </summary>
-    Public P5_T1() As Double
-    Public P5_T2() As Double
+    Public P5_T1(5) As Double
+    Public P5_T2(5) As Double
 
     ''' <summary>
     ''' Type_Doll starts as Nothing. Calling a String method such as Trim on it before it is
