@@ -7,7 +7,7 @@ Imports 소녀전선
 Module UI
     Private main As F1
 
-    Sub Run(steps As Action)
+    Sub Run(steps As Action(Of F1))
         If main Is Nothing Then
             Dim t As New Threading.Thread(Sub() Global.소녀전선.My.MyProject.Application.Run({}))
             t.SetApartmentState(Threading.ApartmentState.STA)
@@ -18,6 +18,46 @@ Module UI
                 main = Application.OpenForms.OfType(Of F1).FirstOrDefault()
             Loop Until main IsNot Nothing AndAlso main.Visible AndAlso main.InvokeRequired
         End If
-        main.Invoke(steps)
+        main.Invoke(Sub() steps(Global.소녀전선.My.MyProject.Forms.F1))
+    End Sub
+
+    ' Answers each file dialog that opens during the steps with the path, and closes each message
+    ' box, returning their captions.
+    Function Answering(path As String, steps As Action) As List(Of String)
+        Dim captions As New List(Of String)
+        Dim timer As New Timer With {.Interval = 200}
+        AddHandler timer.Tick, Sub()
+                                   For Each dialog In Application.OpenForms.Cast(Of Form).Where(Function(f) f.Modal).ToList()
+                                       Dim fileName = Descendants(dialog).OfType(Of ComboBox).FirstOrDefault(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown)
+                                       If fileName Is Nothing Then
+                                           captions.Add(dialog.Text)
+                                           dialog.Close()
+                                       Else
+                                           fileName.Text = path
+                                           CType(dialog.AcceptButton, Button).PerformClick()
+                                       End If
+                                   Next
+                               End Sub
+        timer.Start()
+        Try
+            steps()
+        Finally
+            timer.Dispose()
+        End Try
+        Return captions
+    End Function
+
+    Iterator Function Descendants(parent As Control) As IEnumerable(Of Control)
+        For Each child As Control In parent.Controls
+            Yield child
+            For Each grandchild In Descendants(child)
+                Yield grandchild
+            Next
+        Next
+    End Function
+
+    ' Raises a control's Click as a mouse click does, for controls that have no PerformClick.
+    Sub Click(target As Control)
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(target, {EventArgs.Empty})
     End Sub
 End Module
