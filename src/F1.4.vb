@@ -180,7 +180,7 @@ Partial Public Class F1
         P3_DG1.Rows.Clear() : P3_T11.Text = "" : P3_T12.Text = ""
     End Sub
     Sub P3_B22_Click(sender As Object, e As EventArgs) Handles P3_B22.Click
-        P3_DG2.Rows.Clear() : P3_T21.Text = ""
+        P3_DG2.Rows.Clear() : P3_T22.Text = ""
     End Sub
     Sub P4_B12_Click(sender As Object, e As EventArgs) Handles P4_B12.Click
         If P4_DG1.Rows.Count > 0 Then P4_DG1.Rows.Clear()
