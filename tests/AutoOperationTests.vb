@@ -13,7 +13,7 @@ Public Class AutoOperationTests
         Next
         form.P4_CB_oa.Text = power : form.P4_CB_H_max.Text = hourMax : form.P4_CB_exp.Text = exp
         form.P4_B11.PerformClick()
-        Return form.P4_DG1.Rows.Cast(Of DataGridViewRow).Select(Function(row) CStr(row.Cells(0).Value)).ToArray()
+        Return Column(form.P4_DG1, 0)
     End Function
 
     <Fact>

@@ -21,10 +21,6 @@ Public Class LogisticsTests
         form.P1_B11.PerformClick()
     End Sub
 
-    Private Shared Function Column(grid As DataGridView, index As Integer) As String()
-        Return grid.Rows.Cast(Of DataGridViewRow).Select(Function(row) CStr(row.Cells(index).Value)).ToArray()
-    End Function
-
     <Fact>
     Sub J2_Recommendation_ranks_the_missions_within_the_limits()
         UI.Run(Sub(form)

@@ -1,10 +1,6 @@
 Imports 소녀전선
 
 Public Class ProductionTests
-    Private Shared Function Names(grid As DataGridView, column As Integer) As String()
-        Return grid.Rows.Cast(Of DataGridViewRow).Select(Function(row) CStr(row.Cells(column).Value)).ToArray()
-    End Function
-
     <Fact>
     Sub J7_Dolls_are_listed_by_production_time()
         UI.Run(Sub(form)
@@ -12,7 +8,7 @@ Public Class ProductionTests
                    form.P3_T11.Text = "01" : form.P3_T12.Text = "00"
                    Assert.Equal({"1", "0"}, {form.P3_T11.Text, form.P3_T12.Text})
                    form.P3_B11.PerformClick()
-                   Assert.Equal({"HG09", "HG20", "RF01", "RF09", "RF17"}, Names(form.P3_DG1, 2))
+                   Assert.Equal({"HG09", "HG20", "RF01", "RF09", "RF17"}, Column(form.P3_DG1, 2))
                    Assert.Equal({"★★★★", "HG"}, {form.P3_DG1(0, 0).Value, form.P3_DG1(1, 0).Value})
                    form.P3_B12.PerformClick()
                    Assert.Equal(0, form.P3_DG1.Rows.Count)
@@ -40,7 +36,7 @@ Public Class ProductionTests
                    form.Tab1.SelectedTab = form.TP3
                    form.P3_T22.Text = "15"
                    form.P3_B21.PerformClick()
-                   Assert.Equal({"도트사이트 A", "도트사이트 B", "도트사이트 C", "도트사이트 D", "도트사이트 E", "도트사이트 F"}, Names(form.P3_DG2, 1))
+                   Assert.Equal({"도트사이트 A", "도트사이트 B", "도트사이트 C", "도트사이트 D", "도트사이트 E", "도트사이트 F"}, Column(form.P3_DG2, 1))
                    form.P3_B22.PerformClick()
                    Assert.Equal({0, 0}, {form.P3_DG2.Rows.Count, form.P3_T22.TextLength})
                    form.P3_B21.PerformClick()

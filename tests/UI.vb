@@ -56,6 +56,10 @@ Module UI
         Next
     End Function
 
+    Function Column(grid As DataGridView, index As Integer) As String()
+        Return grid.Rows.Cast(Of DataGridViewRow).Select(Function(row) CStr(row.Cells(index).Value)).ToArray()
+    End Function
+
     ' Raises a control's Click as a mouse click does, for controls that have no PerformClick.
     Sub Click(target As Control)
         GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(target, {EventArgs.Empty})
