@@ -13,6 +13,11 @@ Module UI
             t.SetApartmentState(Threading.ApartmentState.STA)
             t.IsBackground = True
             t.Start()
+            ' Ends the program's message loop before the runner exits, so that no paint is cut off.
+            AddHandler AppDomain.CurrentDomain.ProcessExit, Sub()
+                                                               main.Invoke(Sub() main.Close())
+                                                               t.Join()
+                                                           End Sub
             Do
                 Threading.Thread.Sleep(100)
                 main = Application.OpenForms.OfType(Of F1).FirstOrDefault()
