@@ -91,25 +91,24 @@ Partial Public Class F1
 
     ' /////////////////////////////////////// Tap M_2 ////////////////////////////////////////////
     Sub T21_TextChanged(sender As Object, e As EventArgs) Handles T21.TextChanged
-        If IsNumeric(T21.Text) = False Then
-            ' Writing "0" fires this handler again, and that pass is numeric, so bad input resets
-            ' both the box and AddPoint_R to 0.
+        If IsNumeric(T21.Text) = False OrElse Math.Abs(CDbl(T21.Text)) > Integer.MaxValue Then
+            ' Writing "0" fires this handler again, and that pass is numeric, so bad input or a
+            ' value past the Int32 range resets both the box and AddPoint_R to 0.
             T21.Text = 0
         Else
-            ' CInt rounds halves to even, so "2.5" gives 2 and "3.5" gives 4. A value outside the
-            ' Int32 range throws an OverflowException.
+            ' CInt rounds halves to even, so "2.5" gives 2 and "3.5" gives 4.
             AddPoint_R = CInt(T21.Text)
         End If
     End Sub
     Sub T22_TextChanged(sender As Object, e As EventArgs) Handles T22.TextChanged
-        If IsNumeric(T22.Text) = False Then
+        If IsNumeric(T22.Text) = False OrElse Math.Abs(CDbl(T22.Text)) > Integer.MaxValue Then
             T22.Text = 0
         Else
             AddPoint_A = CInt(T22.Text)
         End If
     End Sub
     Sub T23_TextChanged(sender As Object, e As EventArgs) Handles T23.TextChanged
-        If IsNumeric(T23.Text) = False Then
+        If IsNumeric(T23.Text) = False OrElse Math.Abs(CDbl(T23.Text)) > Integer.MaxValue Then
             T23.Text = 0
         Else
             AddPoint_F = CInt(T23.Text)
@@ -129,7 +128,9 @@ Partial Public Class F1
         ' the current cell.
         Type_Doll = P3_DG1.Item(1, P3_DG1.CurrentCellAddress.Y).Value
 
-        ' A type other than these six leaves the picture unchanged.
+        ' A type other than these six leaves the picture unchanged. A replaced picture is disposed,
+        ' which also frees its file.
+        Dim oldImage As Image = P3_Doll_Image.Image
         Select Case Type_Doll
             Case "HG"
                 P3_Doll_Image.Image = Image.FromFile(Application.StartupPath + "/image/HG/" + P3_DG1.Item(2, P3_DG1.CurrentCellAddress.Y).Value + ".gif")
@@ -144,12 +145,13 @@ Partial Public Class F1
             Case "SG"
                 P3_Doll_Image.Image = Image.FromFile(Application.StartupPath + "/image/SG/" + P3_DG1.Item(2, P3_DG1.CurrentCellAddress.Y).Value + ".gif")
         End Select
+        If oldImage IsNot Nothing AndAlso oldImage IsNot P3_Doll_Image.Image Then oldImage.Dispose()
 
 
     End Sub
 
     Sub T24_TextChanged(sender As Object, e As EventArgs) Handles T24.TextChanged
-        If IsNumeric(T24.Text) = False Then
+        If IsNumeric(T24.Text) = False OrElse Math.Abs(CDbl(T24.Text)) > Integer.MaxValue Then
             T24.Text = 0
         Else
             AddPoint_P = CInt(T24.Text)

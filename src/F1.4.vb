@@ -203,8 +203,8 @@ Partial Public Class F1
         ' 열기
         Dim arr(20) As String
         ' All fields from all lines go into one flat array in file order. That gives 9 + 3 + 4 + 5
-        ' = 21 fields, arr(0) to arr(20), which is exactly what P1_B31 writes. A file with more
-        ' fields overruns arr.
+        ' = 21 fields, arr(0) to arr(20), which is exactly what P1_B31 writes. Fields past the
+        ' 21st are ignored.
         Using Parser As New Microsoft.VisualBasic.FileIO.TextFieldParser(InputFilePATH)
             Parser.TextFieldType = FileIO.FieldType.Delimited
             Parser.SetDelimiters(",")
@@ -215,7 +215,7 @@ Partial Public Class F1
                 currentRow = Parser.ReadFields()
                 Dim currentField As String
                 For Each currentField In currentRow
-                    arr(x) = currentField : x += 1
+                    If x <= UBound(arr) Then arr(x) = currentField : x += 1
                 Next
             Loop
         End Using
@@ -260,8 +260,9 @@ Partial Public Class F1
         ' CB22 is written before CB21 so that it lands in arr(9), which the load step reads back
         ' into CB22.
         PrintLine(nFileNum, P1_CB22.CheckState & ",", P1_CB21.CheckState & ",", P1_CB23.CheckState)
-        PrintLine(nFileNum, T21.Text & ",", T22.Text & ",", T23.Text & ",", T24.Text)
-        PrintLine(nFileNum, P1_I21.Text & ",", P1_I22.Text & ",", P1_I23.Text & ",", P1_I24.Text & ",", P1_I25.Text)
+        ' The texts are written in quotes, so a comma in a box stays inside its field.
+        WriteLine(nFileNum, T21.Text, T22.Text, T23.Text, T24.Text)
+        WriteLine(nFileNum, P1_I21.Text, P1_I22.Text, P1_I23.Text, P1_I24.Text, P1_I25.Text)
         FileClose(nFileNum)
     End Sub
     Sub B_Manual_Click(sender As Object, e As EventArgs) Handles B_Manual.Click

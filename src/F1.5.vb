@@ -152,41 +152,45 @@ Partial Public Class F1
         SaveFileDialog1.FileName = Nothing
         SaveFileDialog1.DefaultExt = "xls"
         SaveFileDialog1.Filter = "EXCELL files (*.xls)|*.xls"
-        SaveFileDialog1.ShowDialog()
+        ' Cancel leaves the export before Excel is started.
+        If SaveFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
 
         Dim path As String = SaveFileDialog1.FileName
         Dim r, c As Short
 
         xlApp = New Excel.Application
-        xlWbs = xlApp.Workbooks.Add(misValue)
-        xlWks = xlWbs.Sheets("sheet1")
+        Try
+            xlWbs = xlApp.Workbooks.Add(misValue)
+            xlWks = xlWbs.Sheets("sheet1")
 
-        For c = 0 To P1_DG1.ColumnCount - 1
-            ' Excel cells are numbered from 1 while grid columns start at 0, hence the offsets of
-            ' 1 and 2.
-            xlWks.Cells(1, c + 1) = P1_DG1.Columns(c).HeaderText
-        Next
-
-        For r = 0 To P1_DG1.Rows.Count - 1
-            For c = 0 To (P1_DG1.ColumnCount() - 1)
-                If c = 0 Then
-                    ' The first column is written with a leading "s", so the exported values
-                    ' differ from what the grid shows.
-                    xlWks.Cells(r + 2, c + 1) = "s" + P1_DG1(c, r).Value.ToString()
-                Else
-                    xlWks.Cells(r + 2, c + 1) = P1_DG1(c, r).Value.ToString()
-                End If
+            For c = 0 To P1_DG1.ColumnCount - 1
+                ' Excel cells are numbered from 1 while grid columns start at 0, hence the offsets of
+                ' 1 and 2.
+                xlWks.Cells(1, c + 1) = P1_DG1.Columns(c).HeaderText
             Next
-        Next
-        ' The legacy workbook format matches the .xls extension the dialog offers.
-        xlWbs.SaveAs(path, Excel.XlFileFormat.xlWorkbookNormal, misValue, misValue, misValue, misValue, Excel.XlSaveAsAccessMode.xlExclusive, misValue, misValue, misValue, misValue, misValue)
-        xlWbs.Close(True, misValue, misValue)
-        ' Excel is told to quit before its objects are released.
-        xlApp.Quit()
 
-        ReleaseObject(xlWks)
-        ReleaseObject(xlWbs)
-        ReleaseObject(xlApp)
+            For r = 0 To P1_DG1.Rows.Count - 1
+                For c = 0 To (P1_DG1.ColumnCount() - 1)
+                    If c = 0 Then
+                        ' The first column is written with a leading "s", so the exported values
+                        ' differ from what the grid shows.
+                        xlWks.Cells(r + 2, c + 1) = "s" + P1_DG1(c, r).Value.ToString()
+                    Else
+                        xlWks.Cells(r + 2, c + 1) = P1_DG1(c, r).Value.ToString()
+                    End If
+                Next
+            Next
+            ' The legacy workbook format matches the .xls extension the dialog offers.
+            xlWbs.SaveAs(path, Excel.XlFileFormat.xlWorkbookNormal, misValue, misValue, misValue, misValue, Excel.XlSaveAsAccessMode.xlExclusive, misValue, misValue, misValue, misValue, misValue)
+            xlWbs.Close(True, misValue, misValue)
+        Finally
+            ' Excel is told to quit before its objects are released, also when the export fails.
+            xlApp.Quit()
+
+            ReleaseObject(xlWks)
+            ReleaseObject(xlWbs)
+            ReleaseObject(xlApp)
+        End Try
         MsgBox("완료", MsgBoxStyle.Information, "엑셀로 저장")
 
     End Sub

@@ -98,7 +98,7 @@ Module M1
     Public AddPoint_P As Integer
     Public R(3) As Single
     Public RDMax(3) As Single
-    Public minA As Integer
+    Public minA As Single
     Public maxA As Single
     Public RDMax_MA(3) As Single
 
@@ -179,7 +179,7 @@ Module M1
                     Else
                         Ho(i, j) = "00:" + CStr(Min(i, j))
                     End If
-                ElseIf Min(i, j) < 720 Then
+                ElseIf Min(i, j) < 600 Then
                     ' Min - Int(Min / 60) * 60 is the minute part: 90 gives 90 - 60 = 30.
                     If Min(i, j) - Int(Min(i, j) / 60) * 60 < 10 Then
                         Ho(i, j) = "0" + CStr(Int(Min(i, j) / 60)) + ":0" + CStr(Min(i, j) - Int(Min(i, j) / 60) * 60)
@@ -295,12 +295,11 @@ Module M1
             End If
         Next
 
-        ' minA is an Integer, so a fractional weight is rounded here, and the equality test below
-        ' compares R against the rounded value.
-        minA = CInt(R(0))
+        ' minA is a Single like R, so the equality test below finds a fractional smallest weight.
+        minA = R(0)
         For i = 0 To 3
             If minA > R(i) Then
-                minA = CInt(R(i))
+                minA = R(i)
             End If
         Next
 
@@ -702,7 +701,7 @@ Module M1
             F1.G23.Text = CStr(s(1, 7) + s(2, 7) + s(3, 7) + s(4, 7))
             F1.G24.Text = CStr(s(1, 8) + s(2, 8) + s(3, 8) + s(4, 8))
             F1.G25.Text = CStr(s(1, 9) + s(2, 9) + s(3, 9) + s(4, 9))
-            F1.G26.Text = CStr(s(1, 10) + s(2, 10) + s(3, 10) + s(4, 10) + s(1, 11) + s(2, 11) + s(3, 11) + s(4, 11))
+            F1.G26.Text = CStr(s(1, 11) + s(2, 11) + s(3, 11) + s(4, 11))
         ElseIf P1_CB_Ck1(1) = 1 Then
 
             For i = 0 To 8
@@ -783,7 +782,7 @@ Module M1
             F1.G23.Text = CStr(s(5, 7) + s(6, 7) + s(7, 7) + s(8, 7))
             F1.G24.Text = CStr(s(5, 8) + s(6, 8) + s(7, 8) + s(8, 8))
             F1.G25.Text = CStr(s(5, 9) + s(6, 9) + s(7, 9) + s(8, 9))
-            F1.G26.Text = CStr(s(5, 10) + s(6, 10) + s(7, 10) + s(8, 10) + s(5, 11) + s(6, 11) + s(7, 11) + s(8, 11))
+            F1.G26.Text = CStr(s(5, 11) + s(6, 11) + s(7, 11) + s(8, 11))
         End If
 
     End Sub

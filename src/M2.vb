@@ -233,13 +233,13 @@ Module M2
 
         F1.P5_DG11.Height = (F1.P5_DG11.Rows.Count + 1) * F1.P5_DG11.ColumnHeadersHeight + 3
         F1.P5_DG11.Width = F1.P5_DG11.Columns(0).Width + F1.P5_DG11.Columns(1).Width + 1
+        F1.P5_DG12.Width = F1.P5_DG12.Columns(0).Width + F1.P5_DG12.Columns(1).Width + 1
         ' Dividing the free width by 3 makes the left margin, the gap between the grids and the
         ' right margin equal.
         F1.P5_DG11.Left = (F1.P5_GR1.Width - (F1.P5_DG11.Width + F1.P5_DG12.Width)) / 3
         F1.P5_DG11.Top = (F1.P5_GR1.Height - F1.P5_DG11.Height) / 2
 
         F1.P5_DG12.Height = (F1.P5_DG12.Rows.Count + 1) * F1.P5_DG12.ColumnHeadersHeight + 3
-        F1.P5_DG12.Width = F1.P5_DG12.Columns(0).Width + F1.P5_DG12.Columns(1).Width + 1
         ' Starting at the first grid's width plus twice its left margin leaves a gap the same size
         ' as that margin.
         F1.P5_DG12.Left = F1.P5_DG11.Width + F1.P5_DG11.Location.X * 2
@@ -250,11 +250,11 @@ Module M2
     '■■■■■■■■■■■■■■■■ 프로그램 2 Click ■■■■■■■■■■■■■■■■■■
     Public Sub 작전보고서()
         ' Empty boxes default to level 1, 0 exp and target level 100, so the lookups below always
-        ' get an index.
+        ' get an index; exp that is not a number counts as 0.
         If F1.P5_T11.Text = Nothing Then
             F1.P5_T11.Text = 1
         End If
-        If F1.P5_T13.Text = Nothing Then
+        If IsNumeric(F1.P5_T13.Text) = False Then
             F1.P5_T13.Text = 0
         End If
         If F1.P5_T12.Text = Nothing Then

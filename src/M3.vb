@@ -331,7 +331,7 @@ Module M3
                             ' 22000 passes and one at 22001 fails.
                             If (Not (CDbl(F1.P4_CB_oa.Text) + 1 > AO_G(X, Y, 2))) Then
                                 AO_G_Conditon = 1
-                            ElseIf (Not (F1.P4_CB_drop.Text <= AO_G(X, Y, 7))) Then
+                            ElseIf (Not (CDbl(F1.P4_CB_drop.Text) <= AO_G(X, Y, 7))) Then
                                 AO_G_Conditon = 1
                             ElseIf (Not (F1.P4_CB_exp.Text <= AO_G(X, Y, 9))) Then
                                 AO_G_Conditon = 1
@@ -339,7 +339,7 @@ Module M3
                                 AO_G_Conditon = 1
                             ElseIf (Not (CDbl(F1.P4_CB_H_max.Text) * 60 >= AO_G(X, Y, 1))) Then
                                 AO_G_Conditon = 1
-                            ElseIf (Not (F1.P4_CB_unit.Text >= AO_G(X, Y, 3))) Then
+                            ElseIf (Not (CDbl(F1.P4_CB_unit.Text) >= AO_G(X, Y, 3))) Then
                                 AO_G_Conditon = 1
                             End If
                             If AO_G_Conditon = 0 Then
@@ -364,7 +364,7 @@ Module M3
                         AO_E(X, Y, 9) = Int(AO_E(X, Y, 8) / AO_E(X, Y, 1) * 60)
                         If (Not (CDbl(F1.P4_CB_oa.Text) + 1 > AO_E(X, Y, 2))) Then
                             AO_E_Conditon = 1
-                        ElseIf (Not (F1.P4_CB_drop.Text <= AO_E(X, Y, 7))) Then
+                        ElseIf (Not (CDbl(F1.P4_CB_drop.Text) <= AO_E(X, Y, 7))) Then
                             AO_E_Conditon = 1
                         ElseIf (Not (F1.P4_CB_exp.Text <= AO_E(X, Y, 9))) Then
                             AO_E_Conditon = 1
@@ -372,7 +372,7 @@ Module M3
                             AO_E_Conditon = 1
                         ElseIf (Not (CDbl(F1.P4_CB_H_max.Text) * 60 >= AO_E(X, Y, 1))) Then
                             AO_E_Conditon = 1
-                        ElseIf (Not (F1.P4_CB_unit.Text >= AO_E(X, Y, 3))) Then
+                        ElseIf (Not (CDbl(F1.P4_CB_unit.Text) >= AO_E(X, Y, 3))) Then
                             AO_E_Conditon = 1
                         End If
                         If AO_E_Conditon = 0 Then
@@ -392,7 +392,7 @@ Module M3
                         AO_N(X, Y, 9) = Int(AO_N(X, Y, 8) / AO_N(X, Y, 1) * 60)
                         If (Not (CDbl(F1.P4_CB_oa.Text) + 1 > AO_N(X, Y, 2))) Then
                             AO_N_Conditon = 1
-                        ElseIf (Not (F1.P4_CB_drop.Text <= AO_N(X, Y, 7))) Then
+                        ElseIf (Not (CDbl(F1.P4_CB_drop.Text) <= AO_N(X, Y, 7))) Then
                             AO_N_Conditon = 1
                         ElseIf (Not (F1.P4_CB_exp.Text <= AO_N(X, Y, 9))) Then
                             AO_N_Conditon = 1
@@ -400,7 +400,7 @@ Module M3
                             AO_N_Conditon = 1
                         ElseIf (Not (CDbl(F1.P4_CB_H_max.Text) * 60 >= AO_N(X, Y, 1))) Then
                             AO_N_Conditon = 1
-                        ElseIf (Not (F1.P4_CB_unit.Text >= AO_N(X, Y, 3))) Then
+                        ElseIf (Not (CDbl(F1.P4_CB_unit.Text) >= AO_N(X, Y, 3))) Then
                             AO_N_Conditon = 1
                         End If
                         If AO_N_Conditon = 0 Then

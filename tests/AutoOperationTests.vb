@@ -37,6 +37,14 @@ Public Class AutoOperationTests
                    Assert.Equal({"G1-1", "G1-2", "G1-4", "G1-5", "E1-3"}, Recommend(form, "", "1", ""))
                    ' Exp per hour 900 or more: G1-2 1020, E1-3 2280, N1-2 1260, N1-3 1080.
                    Assert.Equal({"G1-2", "E1-3", "N1-2", "N1-3"}, Recommend(form, "", "", "900"))
+                   ' Drop and units are compared as numbers: no operation drops 10, and 10 units add E1-2 (4 units).
+                   Recommend(form, "", "", "")
+                   form.P4_CB_drop.Text = "10"
+                   form.P4_B11.PerformClick()
+                   Assert.Empty(Column(form.P4_DG1, 0))
+                   form.P4_CB_drop.Text = "" : form.P4_CB_unit.Text = "10"
+                   form.P4_B11.PerformClick()
+                   Assert.Equal({"G1-1", "G1-2", "G1-4", "G1-5", "E1-2", "E1-3", "N1-2", "N1-3"}, Column(form.P4_DG1, 0))
                End Sub)
     End Sub
 End Class

@@ -55,7 +55,11 @@ Public Class LogisticsTests
     <Fact>
     Sub J4_Calculator_sums_four_missions_per_hour_or_per_run()
         UI.Run(Sub(form)
-                   form.Tab1.SelectedTab = form.TP1
+                   ' The score sums each mission's score, whose weighted items it already holds.
+                   Recommend(form, "20", "", "", "", "")
+                   form.P1_I21.Text = "10"
+                   form.P1_B11.PerformClick()
+                   Dim score = Function(column As Integer) form.P1_DG1.Rows.Cast(Of DataGridViewRow).Where(Function(row) {"0-1", "1-2", "6-1", "4-1"}.Contains(CStr(row.Cells(0).Value))).Sum(Function(row) CInt(row.Cells(column).Value))
                    form.CB_L1.Text = "0-1" : form.CB_L2.Text = "1-2" : form.CB_L3.Text = "6-1" : form.CB_L4.Text = "4-1"
                    form.P1_CB12.Checked = True
                    form.P1_CB31.CheckState = CheckState.Checked
@@ -64,12 +68,14 @@ Public Class LogisticsTests
                    ' Labor per hour 151 + 114 + 128 + 126; the excluded ammo is taken from the total.
                    Assert.Equal({"519", "267", "315", "141", "1242", "975"}, {form.G11.Text, form.G12.Text, form.G13.Text, form.G14.Text, form.G15.Text, form.G16.Text})
                    Assert.Equal({"1.2", "2", "0.25", "0", "1.25"}, {form.G21.Text, form.G22.Text, form.G23.Text, form.G24.Text, form.G25.Text})
+                   Assert.Equal(CStr(score(17)), form.G26.Text)
 
                    UI.Click(form.P1_CB32)
                    Assert.False(form.P1_CB31.Checked)
                    form.P1_B21.PerformClick()
                    Assert.Equal({"565", "294", "321", "142", "1322"}, {form.G11.Text, form.G12.Text, form.G13.Text, form.G14.Text, form.G15.Text})
                    Assert.Equal("2", form.G25.Text)
+                   Assert.Equal(CStr(score(10)), form.G26.Text)
 
                    form.P1_B22.PerformClick()
                    Assert.Equal({"", ""}, {form.CB_L1.Text, form.G11.Text})
@@ -94,6 +100,17 @@ Public Class LogisticsTests
                    Assert.False(form.P1_CB22.Checked)
                    Assert.True(form.P1_CB04.Checked)
                    Assert.Equal({"1", "3"}, {form.T21.Text, form.P1_I22.Text})
+
+                   ' A comma in a box is saved and read back; a file with more fields loads its first 21.
+                   form.T21.Text = "1,000" : form.P1_I22.Text = "3,5"
+                   IO.File.Delete(path)
+                   UI.Answering(path, AddressOf form.P1_B31.PerformClick)
+                   form.T21.Text = "0" : form.P1_I22.Text = "0"
+                   UI.Answering(path, AddressOf form.P1_B32.PerformClick)
+                   Assert.Equal({"1,000", "3,5"}, {form.T21.Text, form.P1_I22.Text})
+                   IO.File.AppendAllText(path, "7,8,9")
+                   UI.Answering(path, AddressOf form.P1_B32.PerformClick)
+                   Assert.Equal("1,000", form.T21.Text)
                End Sub)
         IO.File.Delete(path)
     End Sub
@@ -105,6 +122,8 @@ Public Class LogisticsTests
                    Recommend(form, "3", "", "", "", "")
                    Dim captions = UI.Answering(path, AddressOf form.P1_B13.PerformClick)
                    Assert.Equal("엑셀로 저장", captions.Last())
+                   ' Cancel in the save dialog saves nothing and reports nothing.
+                   Assert.DoesNotContain("엑셀로 저장", UI.Answering(Nothing, AddressOf form.P1_B13.PerformClick))
                End Sub)
         Dim lines = IO.File.ReadAllLines(path)
         IO.File.Delete(path)

@@ -9,6 +9,10 @@ Public Class ReportTests
                    form.P5_B11.PerformClick()
                    ' 64600 - (9300 + 500) = 54800 exp: 19 reports of 3000, 2200 left over.
                    Assert.Equal({"19", "2200"}, {form.P5_T14.Text, form.P5_T15.Text})
+                   ' Exp that is not a number counts as 0: 64600 - 9300 = 55300, 19 reports, 1700 left.
+                   form.P5_T13.Text = "abc"
+                   form.P5_B11.PerformClick()
+                   Assert.Equal({"0", "19", "1700"}, {form.P5_T13.Text, form.P5_T14.Text, form.P5_T15.Text})
                    form.P5_B12.PerformClick()
                    Assert.Equal({"", ""}, {form.P5_T11.Text, form.P5_T14.Text})
                End Sub)

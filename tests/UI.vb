@@ -26,15 +26,15 @@ Module UI
         main.Invoke(Sub() steps(Global.소녀전선.My.MyProject.Forms.F1))
     End Sub
 
-    ' Answers each file dialog that opens during the steps with the path, and closes each message
-    ' box, returning their captions.
+    ' Answers each file dialog that opens during the steps with the path (Nothing cancels it), and
+    ' closes each message box, returning their captions.
     Function Answering(path As String, steps As Action) As List(Of String)
         Dim captions As New List(Of String)
         Dim timer As New Timer With {.Interval = 200}
         AddHandler timer.Tick, Sub()
                                    For Each dialog In Application.OpenForms.Cast(Of Form).Where(Function(f) f.Modal).ToList()
                                        Dim fileName = Descendants(dialog).OfType(Of ComboBox).FirstOrDefault(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown)
-                                       If fileName Is Nothing Then
+                                       If fileName Is Nothing OrElse path Is Nothing Then
                                            captions.Add(dialog.Text)
                                            dialog.Close()
                                        Else
