@@ -2,7 +2,7 @@ Imports System.Data.OleDb
 Partial Public Class F1
     Inherits System.Windows.Forms.Form
 
-    Sub Form1_Load(sender As Object, e As EventArgs) Handles Me.Load
+    Sub F1_Load(sender As Object, e As EventArgs) Handles Me.Load
 
         ' These defaults and counters are set before the M1 loaders run.
         max_hour = 24

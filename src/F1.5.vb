@@ -140,7 +140,7 @@ Partial Public Class F1
     ''' <summary>
     ''' Exports the grid to the chosen path, with headers in row 1 and data from row 2.
     ''' </summary>
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles P1_B13.Click
+    Private Sub P1_B13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles P1_B13.Click
         Dim xlApp As Excel.Application
         Dim xlWbs As Excel.Workbook
         Dim xlWks As Excel.Worksheet

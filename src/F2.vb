@@ -1,4 +1,4 @@
-' The manual window: B_Manual shows it, Form1_Load keeps it hidden.
+' The manual window: B_Manual shows it, F1_Load keeps it hidden.
 Public Class F2
     Inherits System.Windows.Forms.Form
 
