@@ -204,9 +204,7 @@ Module M1
         Dim Path As String = here + "\data\data_resource.txt"
         Dim CurrentField As String
         Dim CurrentLine As String()
-        ' This local and main_set1 below shadow the module members, so this method leaves the
-        ' module buffer untouched. 36 * 5 = 180 fits in a Byte.
-        Dim total_location As Byte = 36
+        ' This local main_set1 shadows the module buffer, so this method leaves that untouched.
         ' There are 181 slots, but only four blocks of 36 (labor, ammo, food, parts) are read.
         ' More than 181 fields in the file throws.
         Dim main_set1(total_location * 5) As String
@@ -522,7 +520,7 @@ Module M1
                     ' j, not by rank; the rank column carries the order. The label "i-(j+1)" (for
                     ' example "2-1" for i = 2, j = 0) is the same text 계산기 matches against CB_L1
                     ' to CB_L4. The order of the values must match the grid's column order.
-                    F1.P1_DG1.Rows.Insert(x, CStr(i) + "-" + CStr(j + 1), Int(R_sum_RANK2(i, j)), Lv(i, j), Ho(i, j),
+                    F1.P1_DG1.Rows.Insert(x, CStr(i) + "-" + CStr(j + 1), R_sum_RANK2(i, j), Lv(i, j), Ho(i, j),
                         R_Labor(i, j), R_Ammo(i, j), R_Food(i, j), R_Part(i, j), R_Sum(i, j), R_Sum_except(i, j), R_Sum_P_T(i, j),
                         R_Labor_H(i, j), R_Ammo_H(i, j), R_Food_H(i, j), R_Part_H(i, j), R_Sum_H(i, j), R_Sum_except_H(i, j), R_Sum_P_H(i, j),
                         Item(i, j), Item_Rapid_R(i, j), Item_Rapid_M(i, j), Item_Make_D(i, j), Item_Make_E(i, j), Item_Token(i, j),
@@ -534,7 +532,7 @@ Module M1
         Next
 
         ' An Indeterminate box matches neither branch and leaves visibility unchanged.
-        If CByte(F1.P1_CB22.CheckState) = CheckState.Unchecked Then
+        If F1.P1_CB22.CheckState = CheckState.Unchecked Then
             F1.p1r1.Visible = False
             F1.p1r2.Visible = False
             F1.p1r3.Visible = False
@@ -542,7 +540,7 @@ Module M1
             F1.p1r5.Visible = False
             F1.p1r6.Visible = False
             F1.p1r7.Visible = False
-        ElseIf CByte(F1.P1_CB22.CheckState) = CheckState.Checked Then
+        ElseIf F1.P1_CB22.CheckState = CheckState.Checked Then
             F1.p1r1.Visible = True
             F1.p1r2.Visible = True
             F1.p1r3.Visible = True
@@ -552,7 +550,7 @@ Module M1
             F1.p1r7.Visible = True
         End If
 
-        If CByte(F1.P1_CB21.CheckState) = CheckState.Unchecked Then
+        If F1.P1_CB21.CheckState = CheckState.Unchecked Then
             F1.P1R11.Visible = False
             F1.P1R12.Visible = False
             F1.P1R13.Visible = False
@@ -560,7 +558,7 @@ Module M1
             F1.P1R15.Visible = False
             F1.P1R16.Visible = False
             F1.P1R17.Visible = False
-        ElseIf CByte(F1.P1_CB21.CheckState) = CheckState.Checked Then
+        ElseIf F1.P1_CB21.CheckState = CheckState.Checked Then
             F1.P1R11.Visible = True
             F1.P1R12.Visible = True
             F1.P1R13.Visible = True
@@ -570,13 +568,13 @@ Module M1
             F1.P1R17.Visible = True
         End If
 
-        If CByte(F1.P1_CB23.CheckState) = CheckState.Unchecked Then
+        If F1.P1_CB23.CheckState = CheckState.Unchecked Then
             F1.p1item1.Visible = False
             F1.p1item2.Visible = False
             F1.p1item3.Visible = False
             F1.p1item4.Visible = False
             F1.p1item5.Visible = False
-        ElseIf CByte(F1.P1_CB23.CheckState) = CheckState.Checked Then
+        ElseIf F1.P1_CB23.CheckState = CheckState.Checked Then
             F1.p1item1.Visible = True
             F1.p1item2.Visible = True
             F1.p1item3.Visible = True
@@ -584,13 +582,13 @@ Module M1
             F1.p1item5.Visible = True
         End If
 
-        If CByte(F1.P1_CB24.CheckState) = CheckState.Unchecked Then
+        If F1.P1_CB24.CheckState = CheckState.Unchecked Then
             F1.p1item11.Visible = False
             F1.p1item12.Visible = False
             F1.p1item13.Visible = False
             F1.p1item14.Visible = False
             F1.p1item15.Visible = False
-        ElseIf CByte(F1.P1_CB24.CheckState) = CheckState.Checked Then
+        ElseIf F1.P1_CB24.CheckState = CheckState.Checked Then
             F1.p1item11.Visible = True
             F1.p1item12.Visible = True
             F1.p1item13.Visible = True

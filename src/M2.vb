@@ -176,7 +176,7 @@ Module M2
 
         ' A Byte is enough here, because at most 130 rows are inserted.
         Dim idx As Byte = 0
-        For i As Integer = 0 To 129
+        For i As Integer = 0 To total_doll
             ' A row is shown when both boxes match its first two fields. When both boxes are
             ' empty, every row is shown.
             If (F1.P3_T11.Text = Doll(i, 0)) And (F1.P3_T12.Text = Doll(i, 1)) Then
@@ -196,7 +196,7 @@ Module M2
 
         Dim idx As Byte = 0
 
-        For i As Integer = 0 To 56
+        For i As Integer = 0 To total_equipment
             If F1.P3_T22.Text = Equip(i, 0) Then
                 '대입한다.
                 F1.P3_DG2.Rows.Insert(idx, Equip(i, 1), Equip(i, 2))
