@@ -146,7 +146,6 @@ Partial Public Class F1
         Dim xlWks As Excel.Worksheet
 
         Dim misValue As Object = Reflection.Missing.Value
-        FreeFile()
 
         SaveFileDialog1.InitialDirectory = IO.Directory.GetCurrentDirectory()
         SaveFileDialog1.FileName = Nothing

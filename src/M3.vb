@@ -85,7 +85,7 @@ Module M3
 
         ' The buffer holds 52 × 8 + 1 = 417 fields. The file must supply at least 7 × 52 = 364 of
         ' them, and more than 417 runs past the array.
-        Dim data(CInt(total_AO_G * 8)) As String
+        Dim data(total_AO_G * 8) As String
         Dim ii As Integer
         Using parser As New FileIO.TextFieldParser(filename)
             parser.TextFieldType = FileIO.FieldType.Delimited
@@ -112,12 +112,12 @@ Module M3
                 ' have no data. Those slots stay Nothing.
                 If Not (X = 0 And Y > 4) Then
                     AO_G(X, Y, 1) = data(ii)
-                    AO_G(X, Y, 2) = data(CInt(total_AO_G * 1 + ii)) ''연속
-                    AO_G(X, Y, 3) = data(CInt(total_AO_G * 2 + ii)) ''부대
-                    AO_G(X, Y, 4) = data(CInt(total_AO_G * 3 + ii)) ''전투력
-                    AO_G(X, Y, 5) = data(CInt(total_AO_G * 4 + ii)) ''경험치
-                    AO_G(X, Y, 6) = data(CInt(total_AO_G * 5 + ii)) ''전술 포인트
-                    AO_G(X, Y, 7) = data(CInt(total_AO_G * 6 + ii)) ''드랍 확률
+                    AO_G(X, Y, 2) = data(total_AO_G * 1 + ii) ''연속
+                    AO_G(X, Y, 3) = data(total_AO_G * 2 + ii) ''부대
+                    AO_G(X, Y, 4) = data(total_AO_G * 3 + ii) ''전투력
+                    AO_G(X, Y, 5) = data(total_AO_G * 4 + ii) ''경험치
+                    AO_G(X, Y, 6) = data(total_AO_G * 5 + ii) ''전술 포인트
+                    AO_G(X, Y, 7) = data(total_AO_G * 6 + ii) ''드랍 확률
                     ii = ii + 1
                 End If
             Next
@@ -171,7 +171,7 @@ Module M3
         ' 8 chapters × 4 missions = 32.
         total_AO_E = 32
 
-        Dim data(CInt(total_AO_E * 8)) As String
+        Dim data(total_AO_E * 8) As String
         Dim ii As Integer
         ' This file is read as code page 949, while the general file uses the parser's default
         ' encoding.
@@ -193,12 +193,12 @@ Module M3
         For X = 1 To 8
             For Y = 1 To 4
                 AO_E(X, Y, 1) = data(ii)
-                AO_E(X, Y, 2) = data(CInt(total_AO_E * 1 + ii)) ''연속
-                AO_E(X, Y, 3) = data(CInt(total_AO_E * 2 + ii)) ''부대
-                AO_E(X, Y, 4) = data(CInt(total_AO_E * 3 + ii)) ''전투력
-                AO_E(X, Y, 5) = data(CInt(total_AO_E * 4 + ii)) ''경험치
-                AO_E(X, Y, 6) = data(CInt(total_AO_E * 5 + ii)) ''전술 포인트
-                AO_E(X, Y, 7) = data(CInt(total_AO_E * 6 + ii)) ''드랍 확률
+                AO_E(X, Y, 2) = data(total_AO_E * 1 + ii) ''연속
+                AO_E(X, Y, 3) = data(total_AO_E * 2 + ii) ''부대
+                AO_E(X, Y, 4) = data(total_AO_E * 3 + ii) ''전투력
+                AO_E(X, Y, 5) = data(total_AO_E * 4 + ii) ''경험치
+                AO_E(X, Y, 6) = data(total_AO_E * 5 + ii) ''전술 포인트
+                AO_E(X, Y, 7) = data(total_AO_E * 6 + ii) ''드랍 확률
                 ii = ii + 1
             Next
         Next
@@ -242,7 +242,7 @@ Module M3
         ' never select night missions.
         total_AO_N = 24
 
-        Dim data(CInt(total_AO_N * 8)) As String
+        Dim data(total_AO_N * 8) As String
         Dim ii As Integer
         Using parser As New FileIO.TextFieldParser(filename, System.Text.Encoding.GetEncoding(949))
             parser.TextFieldType = FileIO.FieldType.Delimited
@@ -262,17 +262,17 @@ Module M3
         For X = 1 To 6
             For Y = 1 To 4
                 AO_N(X, Y, 1) = data(ii)
-                AO_N(X, Y, 2) = data(CInt(total_AO_N * 1 + ii)) ''연속
-                AO_N(X, Y, 3) = data(CInt(total_AO_N * 2 + ii)) ''부대
-                AO_N(X, Y, 4) = data(CInt(total_AO_N * 3 + ii)) ''전투력
-                AO_N(X, Y, 5) = data(CInt(total_AO_N * 4 + ii)) ''경험치
-                AO_N(X, Y, 6) = data(CInt(total_AO_N * 5 + ii)) ''전술 포인트
-                AO_N(X, Y, 7) = data(CInt(total_AO_N * 6 + ii)) ''드랍 확률
+                AO_N(X, Y, 2) = data(total_AO_N * 1 + ii) ''연속
+                AO_N(X, Y, 3) = data(total_AO_N * 2 + ii) ''부대
+                AO_N(X, Y, 4) = data(total_AO_N * 3 + ii) ''전투력
+                AO_N(X, Y, 5) = data(total_AO_N * 4 + ii) ''경험치
+                AO_N(X, Y, 6) = data(total_AO_N * 5 + ii) ''전술 포인트
+                AO_N(X, Y, 7) = data(total_AO_N * 6 + ii) ''드랍 확률
                 ii = ii + 1
             Next
         Next
     End Sub
-    Private Z, X, Y As Integer
+    Private X, Y As Integer
     Private A As Byte
     ''' <summary>
     ''' All three Info_Auto_Oper loaders must run first, or fields 1 to 7 are still Nothing.
@@ -309,8 +309,7 @@ Module M3
             F1.P4_DG1.Rows.Clear()
         End If
 
-        ' The grid holds at most 52 + 32 + 24 = 108 rows, so the Byte counter never overflows in
-        ' CByte.
+        ' The grid holds at most 52 + 32 + 24 = 108 rows, so the Byte counter never overflows.
         A = 0
         If P4_CB_CK2(0) = 1 Then
             For X = 0 To 8
@@ -345,8 +344,8 @@ Module M3
                             If AO_G_Conditon = 0 Then
                                 ' The column order is ID, duration text, then fields 2, 3, 8, 9,
                                 ' 5, 6 and 7. It must match the grid's column order.
-                                F1.P4_DG1.Rows.Insert(CInt(A), "G" & X & "-" & Y, AO_G(X, Y, 0), AO_G(X, Y, 2), AO_G(X, Y, 3), AO_G(X, Y, 8), AO_G(X, Y, 9), AO_G(X, Y, 5), AO_G(X, Y, 6), AO_G(X, Y, 7))
-                                A = CByte(A + 1)
+                                F1.P4_DG1.Rows.Insert(A, "G" & X & "-" & Y, AO_G(X, Y, 0), AO_G(X, Y, 2), AO_G(X, Y, 3), AO_G(X, Y, 8), AO_G(X, Y, 9), AO_G(X, Y, 5), AO_G(X, Y, 6), AO_G(X, Y, 7))
+                                A = A + 1
                             End If
                         End If
                     Next
@@ -376,8 +375,8 @@ Module M3
                             AO_E_Conditon = 1
                         End If
                         If AO_E_Conditon = 0 Then
-                            F1.P4_DG1.Rows.Insert(CInt(A), "E" & X & "-" & Y, AO_E(X, Y, 0), AO_E(X, Y, 2), AO_E(X, Y, 3), AO_E(X, Y, 8), AO_E(X, Y, 9), AO_E(X, Y, 5), AO_E(X, Y, 6), AO_E(X, Y, 7))
-                            A = CByte(A + 1)
+                            F1.P4_DG1.Rows.Insert(A, "E" & X & "-" & Y, AO_E(X, Y, 0), AO_E(X, Y, 2), AO_E(X, Y, 3), AO_E(X, Y, 8), AO_E(X, Y, 9), AO_E(X, Y, 5), AO_E(X, Y, 6), AO_E(X, Y, 7))
+                            A = A + 1
                         End If
                     Next
                 End If
@@ -404,8 +403,8 @@ Module M3
                             AO_N_Conditon = 1
                         End If
                         If AO_N_Conditon = 0 Then
-                            F1.P4_DG1.Rows.Insert(CInt(A), "N" & X & "-" & Y, AO_N(X, Y, 0), AO_N(X, Y, 2), AO_N(X, Y, 3), AO_N(X, Y, 8), AO_N(X, Y, 9), AO_N(X, Y, 5), AO_N(X, Y, 6), AO_N(X, Y, 7))
-                            A = CByte(A + 1)
+                            F1.P4_DG1.Rows.Insert(A, "N" & X & "-" & Y, AO_N(X, Y, 0), AO_N(X, Y, 2), AO_N(X, Y, 3), AO_N(X, Y, 8), AO_N(X, Y, 9), AO_N(X, Y, 5), AO_N(X, Y, 6), AO_N(X, Y, 7))
+                            A = A + 1
                         End If
                     Next
                 End If
