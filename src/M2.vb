@@ -24,7 +24,6 @@ Module M2
         ' The buffer holds 130 × 6 + 1 slots. A file with more fields than that stops loading with
         ' an index error.
         Dim arr(((total_doll + 1) * 6)) As String '0부터 총갯수 
-        Dim data As String
         Dim idx As Integer
         ' Code page 949 is the Korean encoding the data files must be saved in.
         Using MyReader As New Microsoft.VisualBasic.FileIO.TextFieldParser(fileName, Text.Encoding.GetEncoding(949))
@@ -36,8 +35,7 @@ Module M2
             While Not MyReader.EndOfData
                 Dim currentRow As String() = MyReader.ReadFields() 'textfield 배열
                 For Each currentField In currentRow
-                    data = currentField 'currentfield를 data에 대입
-                    arr(idx) = data
+                    arr(idx) = currentField
                     idx = idx + 1
                 Next
             End While
@@ -66,8 +64,7 @@ Module M2
             While Not MyReader2.EndOfData
                 Dim currentRow2 As String() = MyReader2.ReadFields() 'textfield 배열
                 For Each currentField As String In currentRow2
-                    data = currentField 'currentfield를 data에 대입
-                    arr2(idx) = data
+                    arr2(idx) = currentField
                     idx = idx + 1
                 Next
             End While
@@ -143,7 +140,6 @@ Module M2
 
         Dim fileName3 As String = IO.Directory.GetCurrentDirectory + "\data\data_exp.txt"
         Dim arr3(100) As String
-        Dim data As String
         Dim i As Integer
 
         Using MyReader3 As New Microsoft.VisualBasic.FileIO.TextFieldParser(fileName3, Text.Encoding.GetEncoding(949))
@@ -155,8 +151,7 @@ Module M2
             While Not MyReader3.EndOfData
                 Dim currentRow3 As String() = MyReader3.ReadFields() 'textfield 배열
                 For Each currentField As String In currentRow3
-                    data = currentField 'currentfield를 data에 대입
-                    arr3(i) = data
+                    arr3(i) = currentField
                     i = i + 1
                 Next
             End While
